@@ -15,6 +15,9 @@ Namespace Global.C1.Win.C1Editor.ToolStrips
 
         Private Sub Toggle(style As FontStyle)
             If Editor Is Nothing Then Return
+            ' Selecting anew makes Mono read the font of the selection's own first character,
+            ' not the one before it, where a mouse selection starts on a change of style.
+            Editor.Select(Editor.SelectionStart, Editor.SelectionLength)
             ' A selection of mixed fonts has no SelectionFont: it takes the editor's font.
             Dim font = If(Editor.SelectionFont, Editor.Font)
             Editor.SelectionFont = New Font(font, font.Style Xor style)
